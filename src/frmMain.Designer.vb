@@ -115,6 +115,7 @@ Partial Class frmMain
         Me.NotesTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.DataBindingSource, "Notes", True))
         Me.NotesTextBox.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.NotesTextBox.Location = New System.Drawing.Point(0, 321)
+        Me.NotesTextBox.MaxLength = 255
         Me.NotesTextBox.Multiline = True
         Me.NotesTextBox.Name = "NotesTextBox"
         Me.NotesTextBox.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
