@@ -21,15 +21,14 @@ Public Class PrintableTextBox
     Public Sub RenderPage(ByVal sender As Object, ByVal ev As PrintPageEventArgs) Implements IPrintableObject.RenderPage
         Dim rest As String = Me.Text.Substring(nextChar)
         Dim charsFitted, linesFilled As Integer
-        ' Mono's printer graphics draws in points whatever its PageUnit says, so the page is laid out
-        ' in points, which every graphics honors alike; MarginBounds is in hundredths of an inch.
-        ev.Graphics.PageUnit = GraphicsUnit.Point
-        Dim bounds As New RectangleF(ev.MarginBounds.X * 0.72F, ev.MarginBounds.Y * 0.72F, ev.MarginBounds.Width * 0.72F, ev.MarginBounds.Height * 0.72F)
 
+        ' Mono's printer graphics, the one that reports no visible clip, draws in points rather than
+        ' in hundredths of an inch, the unit of MarginBounds; it keeps its transform from page to page.
+        If ev.Graphics.VisibleClipBounds.IsEmpty Then ev.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
         ' Only whole lines that fit count, and exactly those characters are drawn, unclipped, so
         ' that no text is lost where drawing and measuring disagree.
-        ev.Graphics.MeasureString(rest, Me.Font, bounds.Size, New StringFormat(StringFormatFlags.LineLimit), charsFitted, linesFilled)
-        ev.Graphics.DrawString(rest.Substring(0, charsFitted), Me.Font, Brushes.Black, bounds, New StringFormat(StringFormatFlags.NoClip))
+        ev.Graphics.MeasureString(rest, Me.Font, ev.MarginBounds.Size, New StringFormat(StringFormatFlags.LineLimit), charsFitted, linesFilled)
+        ev.Graphics.DrawString(rest.Substring(0, charsFitted), Me.Font, Brushes.Black, ev.MarginBounds, New StringFormat(StringFormatFlags.NoClip))
         nextChar += charsFitted
         ev.HasMorePages = nextChar < Me.Text.Length
         ' After the last page the next print or preview starts from the top again.
