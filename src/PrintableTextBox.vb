@@ -1,4 +1,3 @@
-Imports System.Drawing.Printing
 ''' <summary>
 ''' A text box that prints and previews its own text through an ObjectPrinter.
 ''' </summary>

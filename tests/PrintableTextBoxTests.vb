@@ -1,8 +1,3 @@
-Imports System.Drawing
-Imports System.Drawing.Printing
-Imports System.IO
-Imports System.Linq
-
 Public Class PrintableTextBoxTests
 
     Private Shared Function Lines(ByVal count As Integer) As String()
@@ -39,19 +34,37 @@ Public Class PrintableTextBoxTests
         Directory.CreateDirectory(folder)
         Dim before As String() = Directory.GetFiles(folder, "*.pdf")
         Dim box As New PrintableTextBox With {.Multiline = True, .Text = String.Join(vbCrLf, Lines(150))}
-        CType(box, IPrintableObject).Print()
+        box.Print()
 
-        Dim pdf As String = Nothing
+        Dim info As String = ""
         For wait As Integer = 1 To 60
             Threading.Thread.Sleep(1000)
-            pdf = Directory.GetFiles(folder, "*.pdf").Except(before).FirstOrDefault()
-            If pdf IsNot Nothing Then Exit For
+            Dim pdf As String = Directory.GetFiles(folder, "*.pdf").Except(before).FirstOrDefault()
+            If pdf IsNot Nothing Then info = Run("pdfinfo", pdf)
+            If info.Contains("Pages:") Then Exit For
         Next
-        Assert.NotNull(pdf)
-        Threading.Thread.Sleep(1000)
-        Assert.InRange(Run("pdfinfo", pdf).Split(CChar(vbLf)).Count(Function(l) l.StartsWith("Pages:") AndAlso CInt(l.Substring(6)) >= 2), 1, 1)
-        Dim printed As String() = Run("pdftotext", pdf & " -").Split(New Char() {CChar(vbLf), CChar(vbFormFeed)}).Select(Function(l) l.Trim()).Where(Function(l) l <> "").ToArray()
+        Dim pages As Integer = CInt(info.Split(CChar(vbLf)).First(Function(l) l.StartsWith("Pages:")).Substring(6))
+        Assert.InRange(pages, 2, 99)
+        Dim printed As String() = Run("pdftotext", Directory.GetFiles(folder, "*.pdf").Except(before).First() & " -").Split(New Char() {CChar(vbLf), CChar(vbFormFeed)}).Select(Function(l) l.Trim()).Where(Function(l) l <> "").ToArray()
         Assert.Equal(Lines(150), printed)
+    End Sub
+
+    <Fact>
+    Public Sub PrintPreviewShowsTheDocumentThatRendersTheText()
+        Dim box As New PrintableTextBox With {.Multiline = True, .Text = String.Join(vbCrLf, Lines(150))}
+        Dim pages As Integer = 0
+        Dim timer As New Timer With {.Interval = 500, .Enabled = True}
+        AddHandler timer.Tick, Sub()
+                                   timer.Stop()
+                                   Dim dialog As PrintPreviewDialog = Application.OpenForms.OfType(Of PrintPreviewDialog)().First()
+                                   Dim controller As New PreviewPrintController
+                                   dialog.Document.PrintController = controller
+                                   dialog.Document.Print()
+                                   pages = controller.GetPreviewPageInfo().Length
+                                   dialog.Close()
+                               End Sub
+        box.PrintPreview()
+        Assert.InRange(pages, 2, 99)
     End Sub
 
     Private Shared Function Run(ByVal command As String, ByVal arguments As String) As String

@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports Microsoft.VisualBasic.ApplicationServices
-
 Public Class SettingsTests
 
     <Fact>
