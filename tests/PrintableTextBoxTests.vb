@@ -36,16 +36,16 @@ Public Class PrintableTextBoxTests
         Dim box As New PrintableTextBox With {.Multiline = True, .Text = String.Join(vbCrLf, Lines(150))}
         box.Print()
 
-        Dim info As String = ""
+        Dim pdf As String = Nothing, info As String = ""
         For wait As Integer = 1 To 60
             Threading.Thread.Sleep(1000)
-            Dim pdf As String = Directory.GetFiles(folder, "*.pdf").Except(before).FirstOrDefault()
+            pdf = Directory.GetFiles(folder, "*.pdf").Except(before).FirstOrDefault()
             If pdf IsNot Nothing Then info = Run("pdfinfo", pdf)
             If info.Contains("Pages:") Then Exit For
         Next
         Dim pages As Integer = CInt(info.Split(CChar(vbLf)).First(Function(l) l.StartsWith("Pages:")).Substring(6))
         Assert.InRange(pages, 2, 99)
-        Dim printed As String() = Run("pdftotext", Directory.GetFiles(folder, "*.pdf").Except(before).First() & " -").Split(New Char() {CChar(vbLf), CChar(vbFormFeed)}).Select(Function(l) l.Trim()).Where(Function(l) l <> "").ToArray()
+        Dim printed As String() = Run("pdftotext", pdf & " -").Split(New Char() {CChar(vbLf), CChar(vbFormFeed)}).Select(Function(l) l.Trim()).Where(Function(l) l <> "").ToArray()
         Assert.Equal(Lines(150), printed)
     End Sub
 
