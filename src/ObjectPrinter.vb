@@ -19,6 +19,8 @@ Public Class ObjectPrinter
         document = New PrintDocument
         previewDialog.Document = document
         previewDialog.ShowDialog()
+        previewDialog.Dispose()
+        document.Dispose()
     End Sub
 
     Private Sub PrintPage(ByVal sender As Object, ByVal ev As PrintPageEventArgs) Handles document.PrintPage
