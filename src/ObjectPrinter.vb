@@ -4,7 +4,7 @@ Public Class ObjectPrinter
     Private WithEvents document As PrintDocument
     Private printObject As IPrintableObject
 
-    Public Sub print(ByVal obj As IPrintableObject)
+    Public Sub Print(ByVal obj As IPrintableObject)
         printObject = obj
         ' Assigning the WithEvents field hooks PrintPage to this class; a local PrintDocument
         ' would print one blank page.

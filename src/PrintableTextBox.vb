@@ -10,7 +10,7 @@ Public Class PrintableTextBox
     Private nextChar As Integer
 
     Public Sub Print() Implements IPrintableObject.Print
-        printer.print(Me)
+        printer.Print(Me)
     End Sub
 
     Public Sub PrintPreview() Implements IPrintableObject.PrintPreview
